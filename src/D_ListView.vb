@@ -1,0 +1,6 @@
+Partial Class D_ListView
+    Partial Public Class T_ShootInfoDataTable
+
+    End Class
+
+End Class
