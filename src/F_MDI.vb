@@ -42,6 +42,73 @@ Public Class F_MDI
 
     End Sub
 
+    '新規集計
+    Private Sub S_Menu_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles S_Menu_New.Click
+
+        If Pub_DataAllCnt > 0 Then
+            If MessageBox.Show("集計済みのデータを削除して、新規に集計しますか？", Pub_SysName, _
+                               MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+                Exit Sub
+            End If
+        End If
+
+        Sub_ExifRead("NEW")
+
+    End Sub
+
+    '追加集計
+    Private Sub S_Menu_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles S_Menu_Add.Click
+
+        Sub_ExifRead("ADD")
+
+    End Sub
+
+    '写真の選択、Exif情報の読込と集計結果レポートの表示
+    Private Sub Sub_ExifRead(ByVal Mode As String)
+
+        Dim openFileDialog1 As New OpenFileDialog()
+        Dim DsResult As New DataSet
+        Dim AryError As New ArrayList
+        Dim FrmResult As F_ExifReadResult
+
+        openFileDialog1.Filter = "写真(*." & Pub_Extension & ")|*." & Pub_Extension
+        openFileDialog1.Multiselect = True
+        openFileDialog1.Title = "集計する写真の選択"
+
+        If openFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+        If openFileDialog1.FileNames.Length > Pub_FileLimit Then
+            MessageBox.Show("Error-Mdi01：一度に集計できる写真は" & Pub_FileLimit & "件までです。", _
+                            Pub_SysName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        Pub_FileList = openFileDialog1.FileNames
+        Pub_ExifReadingMode = Mode
+
+        Pub_Button_OnOff(False, "ALL")
+        Me.Cursor = Cursors.WaitCursor
+
+        Try
+            Pub_ExifRead(DsResult, AryError)
+            Pub_DataAllCnt = VB_DCount("*", "T_ShootInfo", "")
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            Pub_Button_OnOff(Pub_DataAllCnt > 0, "")
+            MessageBox.Show(ex.Message, Pub_SysName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
+
+        Me.Cursor = Cursors.Default
+        Pub_Button_OnOff(Pub_DataAllCnt > 0, "")
+
+        FrmResult = New F_ExifReadResult
+        FrmResult.Result = DsResult
+        FrmResult.Ary_Error = AryError
+        FrmResult.ShowDialog(Me)
+
+    End Sub
+
     'プロダクトキーの登録状況に応じてシステム名と読込上限を設定
     Private Sub Sub_ProductSet()
 

@@ -31,6 +31,10 @@ Namespace Global.System.Data.OleDb
             Inner.Open()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Inner.BeginTransaction())
+        End Function
+
         Public Function CreateCommand() As OleDbCommand
             Return New OleDbCommand("", Me)
         End Function
@@ -51,6 +55,8 @@ Namespace Global.System.Data.OleDb
 
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        ' SQLite runs every command of the connection inside its open transaction.
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -81,6 +87,25 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
+    End Class
+
+
+    Public Class OleDbTransaction
+
+        Private Inner As SqliteTransaction
+
+        Friend Sub New(ByVal Inner As SqliteTransaction)
+            Me.Inner = Inner
+        End Sub
+
+        Public Sub Commit()
+            Inner.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Inner.Rollback()
         End Sub
 
     End Class

@@ -45,19 +45,20 @@ End Module
 
 ''' <summary>
 ''' Answers the modal dialogs that the code under test opens, in order: each answer is the text
-''' of the button to press, and for a file dialog or an input box "|" and the text to type first.
+''' of the button to press, and for a file dialog or an input box "|" and the text to type first;
+''' or an action on the next modal form of the program's own.
 ''' Messages holds the text of each message box answered.
 ''' </summary>
 Friend Class DialogAnswer
     Implements IDisposable
 
     Public ReadOnly Messages As New List(Of String)
-    Private ReadOnly Answers As New Queue(Of String())
+    Private ReadOnly Answers As New Queue(Of Object)
     Private WithEvents Tmr As New Timer With {.Interval = 200}
 
-    Public Sub New(ParamArray Answers As String())
-        For Each Answer As String In Answers
-            Me.Answers.Enqueue(Answer.Split("|"c))
+    Public Sub New(ParamArray Answers As Object())
+        For Each Answer As Object In Answers
+            Me.Answers.Enqueue(If(TypeOf Answer Is String, CStr(Answer).Split("|"c), Answer))
         Next
         Tmr.Start()
     End Sub
@@ -66,7 +67,12 @@ Friend Class DialogAnswer
         If Answers.Count = 0 Then Return
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not F.Modal Then Continue For
-            Dim Answer As String() = Answers.Peek()
+            If TypeOf Answers.Peek() Is Action(Of Form) Then
+                If F.GetType().Assembly IsNot GetType(F_MDI).Assembly Then Continue For
+                CType(Answers.Dequeue(), Action(Of Form))(F)
+                Return
+            End If
+            Dim Answer As String() = CType(Answers.Peek(), String())
             Dim Btn As Button = Func_Controls(Of Button)(F).FirstOrDefault(Function(B) B.Text = Answer(0))
             If Btn Is Nothing Then Continue For
             Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
