@@ -30,6 +30,9 @@ Partial Class F_MDI
         Me.Mn_Edit = New System.Windows.Forms.ToolStripMenuItem
         Me.Mn_Sum = New System.Windows.Forms.ToolStripMenuItem
         Me.Mn_Setting = New System.Windows.Forms.ToolStripMenuItem
+        Me.Mn_Help = New System.Windows.Forms.ToolStripMenuItem
+        Me.Mn_Help_Version = New System.Windows.Forms.ToolStripMenuItem
+        Me.Mn_Help_Key = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.S_Menu_New = New System.Windows.Forms.ToolStripButton
         Me.S_Menu_Add = New System.Windows.Forms.ToolStripButton
@@ -47,7 +50,7 @@ Partial Class F_MDI
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mn_File, Me.Mn_Edit, Me.Mn_Sum, Me.Mn_Setting})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mn_File, Me.Mn_Edit, Me.Mn_Sum, Me.Mn_Setting, Me.Mn_Help})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(784, 24)
@@ -89,6 +92,22 @@ Partial Class F_MDI
         '
         Me.Mn_Setting.Name = "Mn_Setting"
         Me.Mn_Setting.Text = "設定(&O)"
+        '
+        'Mn_Help
+        '
+        Me.Mn_Help.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mn_Help_Version, Me.Mn_Help_Key})
+        Me.Mn_Help.Name = "Mn_Help"
+        Me.Mn_Help.Text = "ヘルプ(&H)"
+        '
+        'Mn_Help_Version
+        '
+        Me.Mn_Help_Version.Name = "Mn_Help_Version"
+        Me.Mn_Help_Version.Text = "バージョン情報(&A)"
+        '
+        'Mn_Help_Key
+        '
+        Me.Mn_Help_Key.Name = "Mn_Help_Key"
+        Me.Mn_Help_Key.Text = "プロダクトキー登録(&K)"
         '
         'ToolStrip1
         '
@@ -188,6 +207,9 @@ Partial Class F_MDI
     Friend WithEvents Mn_Edit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mn_Sum As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mn_Setting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mn_Help As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mn_Help_Version As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Mn_Help_Key As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents S_Menu_New As System.Windows.Forms.ToolStripButton
     Friend WithEvents S_Menu_Add As System.Windows.Forms.ToolStripButton

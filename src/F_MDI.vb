@@ -24,6 +24,77 @@ Public Class F_MDI
 
         Pub_Button_OnOff(Pub_DataAllCnt > 0, "")
 
+        Sub_Information()
+
+    End Sub
+
+    '未読のお知らせのうち最も古いものを表示
+    Private Sub Sub_Information()
+
+        Dim DBCmd As OleDb.OleDbCommand
+        Dim DBReader As OleDb.OleDbDataReader
+        Dim FrmInfo As New F_Information
+
+        Try
+            DBCmd = New OleDb.OleDbCommand("SELECT SEQ, Title, InfoDate, URL, Messege FROM T_Information" _
+                                           & " WHERE ReadFlg IS NULL OR ReadFlg <> 'Y' ORDER BY SEQ", Pub_con)
+            DBReader = DBCmd.ExecuteReader()
+
+            If DBReader.Read() = False Then
+                DBReader.Close()
+                Exit Sub
+            End If
+
+            FrmInfo.txt_SEQ.Text = VB_Nz(DBReader.GetValue(0))
+            FrmInfo.lbl_Title.Text = VB_Nz(DBReader.GetValue(1))
+            FrmInfo.lbl_InfoDate.Text = VB_Nz(DBReader.GetValue(2))
+            FrmInfo.Link_URL.Text = VB_Nz(DBReader.GetValue(3))
+            FrmInfo.lbl_Messege.Text = VB_Nz(DBReader.GetValue(4))
+            DBReader.Close()
+            DBCmd.Dispose()
+
+        Catch ex As Exception
+            MessageBox.Show("Error-Mdi02：お知らせを読み込めません。" & vbCrLf & ex.Message, _
+                            Pub_SysName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
+
+        FrmInfo.ShowDialog()
+
+    End Sub
+
+    'バージョン情報
+    Private Sub Mn_Help_Version_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mn_Help_Version.Click
+
+        Dim FrmVersion As New F_Version
+        FrmVersion.ShowDialog(Me)
+
+    End Sub
+
+    'プロダクトキー登録
+    Private Sub Mn_Help_Key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mn_Help_Key.Click
+
+        Dim KeyID As String
+
+        KeyID = InputBox("プロダクトキーを入力してください。", Pub_SysName)
+        If KeyID.Length = 0 Then Exit Sub
+
+        Try
+            Pub_ProductKey_Store(KeyID)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Pub_SysName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
+
+        Sub_ProductSet()
+        Pub_Button_OnOff(Pub_DataAllCnt > 0, "")
+
+        If Pub_ProductFLG = True Then
+            MessageBox.Show("プロダクトキーを登録しました。", Pub_SysName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("Error-Mdi03：プロダクトキーが正しくありません。", Pub_SysName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+
     End Sub
 
     'フォームクローズ（集計データの切断と最適化）
