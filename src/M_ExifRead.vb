@@ -31,7 +31,11 @@ Module M_ExifRead
         Dim TblOverlap1 As DataTable = DsResult.Tables.Add("Overlap1")
         Dim TblOverlap2 As DataTable = DsResult.Tables.Add("Overlap2")
         Dim FilePath As String
+        Dim PicDir As String
+        Dim PicName As String
         Dim Values() As Object
+        Dim InsertSQL As String = "INSERT INTO T_ShootInfo (PicDir, PicName, " & String.Join(", ", ExifColumns) & ") VALUES (?, ?" _
+                                  & String.Concat(Enumerable.Repeat(", ?", ExifColumns.Length)) & ")"
         Dim ErrContent As String = ""
 
         For Each Tbl As DataTable In DsResult.Tables
@@ -50,10 +54,13 @@ Module M_ExifRead
 
             For Each FilePath In Pub_FileList
 
+                PicDir = IO.Path.GetDirectoryName(FilePath)
+                PicName = IO.Path.GetFileName(FilePath)
+
                 '同じフォルダ・ファイル名が集計済み
                 DBCmd.Parameters.Clear()
-                DBCmd.Parameters.AddWithValue("@PicDir", IO.Path.GetDirectoryName(FilePath))
-                DBCmd.Parameters.AddWithValue("@PicName", IO.Path.GetFileName(FilePath))
+                DBCmd.Parameters.AddWithValue("@PicDir", PicDir)
+                DBCmd.Parameters.AddWithValue("@PicName", PicName)
                 If VB_DCountTrn("*", "T_ShootInfo", "PicDir = ? AND PicName = ?", DBCmd) > 0 Then
                     TblOverlap1.Rows.Add(FilePath)
                     Continue For
@@ -76,10 +83,9 @@ Module M_ExifRead
                 End If
 
                 DBCmd.Parameters.Clear()
-                DBCmd.CommandText = "INSERT INTO T_ShootInfo (PicDir, PicName, " & String.Join(", ", ExifColumns) & ") VALUES (?, ?" _
-                                    & String.Concat(Enumerable.Repeat(", ?", ExifColumns.Length)) & ")"
-                DBCmd.Parameters.AddWithValue("@PicDir", IO.Path.GetDirectoryName(FilePath))
-                DBCmd.Parameters.AddWithValue("@PicName", IO.Path.GetFileName(FilePath))
+                DBCmd.CommandText = InsertSQL
+                DBCmd.Parameters.AddWithValue("@PicDir", PicDir)
+                DBCmd.Parameters.AddWithValue("@PicName", PicName)
                 For Each Value As Object In Values
                     DBCmd.Parameters.AddWithValue("@Value", Value)
                 Next
