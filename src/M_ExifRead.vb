@@ -115,11 +115,26 @@ Module M_ExifRead
         Dim ShootDateTime As Date
         Dim Num As Long
         Dim Den As Long
+        Dim Swap As Boolean = False
+        Dim Unit As Integer
 
         Try
+            'MonoのlibgdiplusはファイルのバイトオーダーのままPropertyItemの値を渡すため、ビッグエンディアン（"MM"）は単位ごとに反転
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                Dim Head As String = System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(FilePath))
+                Dim Pos As Integer = Head.IndexOf("Exif" & vbNullChar & vbNullChar, StringComparison.Ordinal)
+                Swap = Pos >= 0 AndAlso Mid(Head, Pos + 7, 2) = "MM"
+            End If
             Using Img As Image = Image.FromFile(FilePath)
                 For Each Item As Imaging.PropertyItem In Img.PropertyItems
-                    Tags(Item.Id) = Item.Value
+                    Dim Value() As Byte = Item.Value
+                    Unit = If(Item.Type = 3, 2, If({4, 5, 9, 10}.Contains(Item.Type), 4, 0))
+                    If Swap And Unit > 0 Then
+                        For i As Integer = 0 To Value.Length - Unit Step Unit
+                            Array.Reverse(Value, i, Unit)
+                        Next
+                    End If
+                    Tags(Item.Id) = Value
                 Next
             End Using
         Catch Exp As Exception

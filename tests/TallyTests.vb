@@ -54,6 +54,19 @@ Public Class TallyTests
         Assert.Equal(IO.Path.GetDirectoryName(Func_Photo("a.jpg")), Func_Sql("SELECT PicDir FROM T_ShootInfo WHERE PicName = 'a.jpg'"))
     End Sub
 
+    ' A big-endian (Motorola) photo is read with the values that exiftool prints, beside a little-endian one.
+    <Fact>
+    Public Sub New_BigEndianExif_StoredWithRightValues()
+        Dim Counts As New List(Of String)
+        Using Answer As New DialogAnswer(Func_Open("bigendian.jpg", "a.jpg"), Func_Result(Counts))
+            F_MDI.S_Menu_New.PerformClick()
+        End Using
+
+        Assert.Equal({"2件", "2件", "0件", "0件"}, Counts)
+        Assert.Equal("2|プログラムAE|0|オート露出|70|70mm|40|F4|0.004|1/250|3200|ISO3200|6|-1.0|-1.0EV",
+                     Func_Sql("SELECT ExposureProgram || '|' || ExposureProgramDisp || '|' || ExposureMode || '|' || ExposureModeDisp || '|' || FocalLength || '|' || FocalLengthDisp || '|' || FValue || '|' || FValueDsip || '|' || ShutterSpeed || '|' || ShutterSpeedDisp || '|' || ISO || '|' || ISODisp || '|' || Orientetion || '|' || ExposureViasValue || '|' || ExposureViasValueDisp FROM T_ShootInfo WHERE PicName = 'bigendian.jpg'"))
+    End Sub
+
     ' Add keeps the tally; a path already in it is a duplicate.
     <Fact>
     Public Sub Add_KeepsRows_SamePathIsDuplicate()
