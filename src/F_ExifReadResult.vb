@@ -282,7 +282,7 @@ Public Class F_ExifReadResult
                         ' section writes a "none" line instead of being left out.
                         StrOutPutStream.WriteLine("")
 
-                        If _DsResult.Tables("Commit").Rows.Count > 0 Then
+                        If IsNothing(_DsResult.Tables("Commit")) = False AndAlso _DsResult.Tables("Commit").Rows.Count > 0 Then
                             StrOutPutStream.WriteLine(TMP2)
 
                             For ctr = 0 To _DsResult.Tables("Commit").Rows.Count - 1

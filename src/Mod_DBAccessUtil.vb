@@ -86,10 +86,12 @@ Module Mod_DBAccessUtil
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-DlpSys00：システムエラーが発生しました。" + vbCrLf _
                                                   & Exp.Message)
+        Finally
+            If Not DBReader Is Nothing Then
+                DBReader.Close()
+            End If
+            DBCmd.Dispose()
         End Try
-
-        DBReader.Close()
-        DBCmd.Dispose()
 
     End Function
 
@@ -119,10 +121,12 @@ Module Mod_DBAccessUtil
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-DlpSys01：システムエラーが発生しました。" + vbCrLf _
                                                   & Exp.Message)
+        Finally
+            If Not DBReader Is Nothing Then
+                DBReader.Close()
+            End If
+            DBCmd.Dispose()
         End Try
-
-        DBReader.Close()
-        DBCmd.Dispose()
 
     End Function
 
@@ -151,10 +155,12 @@ Module Mod_DBAccessUtil
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-DmxSys00：システムエラーが発生しました。" + vbCrLf _
                                                   & Exp.Message)
+        Finally
+            If Not DBReader Is Nothing Then
+                DBReader.Close()
+            End If
+            DBCmd.Dispose()
         End Try
-
-        DBReader.Close()
-        DBCmd.Dispose()
 
     End Function
 
@@ -183,10 +189,12 @@ Module Mod_DBAccessUtil
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-DmxSys01：システムエラーが発生しました。" + vbCrLf _
                                                   & Exp.Message)
+        Finally
+            If Not DBReader Is Nothing Then
+                DBReader.Close()
+            End If
+            DBCmd.Dispose()
         End Try
-
-        DBReader.Close()
-        DBCmd.Dispose()
 
     End Function
 
@@ -247,10 +255,12 @@ Module Mod_DBAccessUtil
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-DmnSys00：システムエラーが発生しました。" + vbCrLf _
                                                   & Exp.Message)
+        Finally
+            If Not DBReader Is Nothing Then
+                DBReader.Close()
+            End If
+            DBCmd.Dispose()
         End Try
-
-        DBReader.Close()
-        DBCmd.Dispose()
 
     End Function
 
@@ -279,10 +289,12 @@ Module Mod_DBAccessUtil
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-DmnSys01：システムエラーが発生しました。" + vbCrLf _
                                                   & Exp.Message)
+        Finally
+            If Not DBReader Is Nothing Then
+                DBReader.Close()
+            End If
+            DBCmd.Dispose()
         End Try
-
-        DBReader.Close()
-        DBCmd.Dispose()
 
     End Function
 

@@ -132,11 +132,16 @@ Namespace Global.System.Data.OleDb
             Me.Inner = Inner
         End Sub
 
+        ' Set by Read. As with OLE DB, a column can be read only while the reader is on a row.
+        Private OnRow As Boolean
+
         Public Function Read() As Boolean
-            Return Inner.Read()
+            OnRow = Inner.Read()
+            Return OnRow
         End Function
 
         Public Function GetValue(ByVal Ordinal As Integer) As Object
+            If Not OnRow Then Throw New InvalidOperationException("There is no current row.")
             Return Inner.GetValue(Ordinal)
         End Function
 

@@ -60,6 +60,25 @@ Public Class DBAccessTests
         Assert.Equal(0.0, VB_DLookupD("ShutterSpeed", "T_ShootInfo", "PicName = 'a.jpg'"))
     End Sub
 
+    ' A lookup that finds no row, or a value that is no number, fails with its error and closes
+    ' its reader, so the table can still be dropped on the same connection.
+    <Fact>
+    Public Sub Lookups_Failing_ErrorAndReaderClosed()
+        Sub_Insert("a.jpg", 200, 0.5)
+        Dim Cases As New Dictionary(Of String, Func(Of Object)) From {
+            {"Error-DlpSys00：", Function() VB_DLookup("ISO", "T_ShootInfo", "PicName = 'x.jpg'")},
+            {"Error-DlpSys01：", Function() VB_DLookupD("PicName", "T_ShootInfo", "")},
+            {"Error-DmxSys00：", Function() VB_DMax("PicName", "T_ShootInfo", "")},
+            {"Error-DmxSys01：", Function() VB_DMaxD("PicName", "T_ShootInfo", "")},
+            {"Error-DmnSys00：", Function() VB_DMin("PicName", "T_ShootInfo", "")},
+            {"Error-DmnSys01：", Function() VB_DMinD("PicName", "T_ShootInfo", "")}}
+        For Each Item As KeyValuePair(Of String, Func(Of Object)) In Cases
+            Assert.StartsWith(Item.Key, Assert.Throws(Of ApplicationException)(Item.Value).Message)
+        Next
+        Dim Cmd As New OleDb.OleDbCommand("DROP TABLE T_ShootInfo", Pub_con)
+        Cmd.ExecuteNonQuery()
+    End Sub
+
     <Fact>
     Public Sub DCount_NoSuchTable_ErrorDctSys00()
         Dim Ex As ApplicationException = Assert.Throws(Of ApplicationException)(Function() VB_DCount("*", "T_None", ""))

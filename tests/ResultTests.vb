@@ -62,10 +62,15 @@ Public Class ResultTests
                       "重複削除されたファイル", "/p/b.jpg", "/p/d.jpg"}, Func_Save(Frm.Ts_All, "5.txt"))
     End Sub
 
-    ' Empty sections of the combined report say so; items with nothing to list are off.
-    <Fact>
-    Public Sub SaveAll_EmptySections()
-        Sub_Show(New ArrayList, Func_Table("Commit"), Func_Table("Overlap1"), Func_Table("Overlap2"))
+    ' Empty sections of the combined report say so, whether their tables are empty or missing;
+    ' items with nothing to list are off.
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub SaveAll_EmptySections(ByVal WithTables As Boolean)
+        If WithTables Then
+            Sub_Show(New ArrayList, Func_Table("Commit"), Func_Table("Overlap1"), Func_Table("Overlap2"))
+        Else
+            Sub_Show(New ArrayList)
+        End If
         Assert.False(Frm.Ts_Commit.Enabled)
         Assert.False(Frm.Ts_Error.Enabled)
         Assert.False(Frm.Ts_Overlap.Enabled)
