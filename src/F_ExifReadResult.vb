@@ -210,7 +210,7 @@ Public Class F_ExifReadResult
 
                 ' Every report starts with the system name and version, then the save time in the
                 ' current culture's format.
-                StrOutPutStream.WriteLine(Pub_SysName & ":1.0.1")
+                StrOutPutStream.WriteLine(Pub_SysName & ":" & Pub_Version)
 
                 StrOutPutStream.WriteLine(Now)
 

@@ -4,7 +4,7 @@ Public Class F_Version
     Private Sub F_Version_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lbl_SystemName.Text = Pub_SysName
         ' Replaces the designer's version text.
-        lbl_Version.Text = "Version 1.0.1"
+        lbl_Version.Text = "Version " & Pub_Version
     End Sub
 
     'ホームページクリック
