@@ -10,9 +10,6 @@ Module M_DBConnect
             Pub_con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" _
                                        & St_Path
             Pub_con.Open()
-
-            Dim ErrContent As String
-            ErrContent = ""
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-Con01：集計データに接続できません。" + vbCrLf _
                                                   & Exp.Message)
@@ -34,9 +31,6 @@ Module M_DBConnect
 
             IO.File.Delete(BaseFile)
             IO.File.Move(OptimizeFile, BaseFile)
-
-            Dim ErrContent As String
-            ErrContent = ""
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-Con02：集計データの最適化に失敗しました。" + vbCrLf _
                                                   & Exp.Message)
@@ -51,9 +45,6 @@ Module M_DBConnect
         Try
             Pub_con.Dispose()
             Pub_con.Close()
-
-            Dim ErrContent As String
-            ErrContent = ""
         Catch Exp As Exception
             Throw New System.ApplicationException("Error-Con03：集計データのクローズに失敗しました。" + vbCrLf _
                                                   & Exp.Message)
